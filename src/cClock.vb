@@ -1,0 +1,21 @@
+Option Explicit On 
+Option Strict On
+
+''' <summary>
+''' Alarm variant of cTime; it inherits the hour, minute and second counters.
+''' </summary>
+Public Class cClock
+    Inherits cTime
+    Public sAlarmTime As String
+    Public Property AlarmTime() As String
+        Get
+            AlarmTime = sAlarmTime
+        End Get
+        Set(ByVal Value As String)
+
+        End Set
+    End Property
+    Public Overrides Sub IncrementSecond()
+       
+    End Sub
+End Class
