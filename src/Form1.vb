@@ -39,16 +39,32 @@ Public Class Form1
         cboMinutes.Text = "0"
         cboSeconds.Text = "0"
         ShowTime()
+        Timer1.Start()
 
     End Sub
     Private Sub ShowTime()
-
-
+        ' While grpTime is enabled a new time is being picked, so the running clock is not shown.
+        If Not grpTime.Enabled Then
+            cboHours.Text = CStr(nClock.Hour)
+            cboMinutes.Text = CStr(nClock.Minute)
+            cboSeconds.Text = CStr(nClock.Second)
+        End If
     End Sub
 
     Private Sub SetTime()
+        Dim intHour As Integer = CInt(cboHours.Text)
+        Dim intMinute As Integer = CInt(cboMinutes.Text)
+        Dim intSecond As Integer = CInt(cboSeconds.Text)
+        If rbnAlarm.Checked Then
+            nClock.AlarmTime = intHour & ":" & intMinute & ":" & intSecond
+        Else
+            nClock.SetTime(intHour, intMinute, intSecond)
+        End If
+    End Sub
 
-
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        nClock.IncrementSecond()
+        ShowTime()
     End Sub
 
     Private Sub AlarmHandler()
@@ -68,7 +84,8 @@ Public Class Form1
 
     Private Sub cmdSet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSet.Click
         ' grpTime is disabled in the designer, so the drop-downs can only be used after Set is
-        ' clicked.
-        grpTime.Enabled = True
+        ' clicked; clicking it again stores the picked time and disables them.
+        If grpTime.Enabled Then SetTime()
+        grpTime.Enabled = Not grpTime.Enabled
     End Sub
 End Class

@@ -12,10 +12,10 @@ Public Class cClock
             AlarmTime = sAlarmTime
         End Get
         Set(ByVal Value As String)
-
+            sAlarmTime = Value
         End Set
     End Property
     Public Overrides Sub IncrementSecond()
-       
+        MyBase.IncrementSecond()
     End Sub
 End Class

@@ -25,7 +25,9 @@ Public Class cTime
         End Get
     End Property
     Public Sub SetTime(ByVal intHour As Integer, ByVal intMinute As Integer, ByVal intSecond As Integer)
-
+        Me.intHour = intHour
+        Me.intMinute = intMinute
+        Me.intSecond = intSecond
     End Sub
     ''' <summary>
     ''' Overridable so cClock can replace the per-second step; the minute and hour steps cannot be
