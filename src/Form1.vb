@@ -39,6 +39,7 @@ Public Class Form1
         cboMinutes.Text = "0"
         cboSeconds.Text = "0"
         ShowTime()
+        AddHandler nClock.Alarm, AddressOf AlarmHandler
         Timer1.Start()
 
     End Sub
@@ -70,7 +71,7 @@ Public Class Form1
     Private Sub AlarmHandler()
 
 
-        MsgBox("ALARM at ", , )
+        MsgBox("ALARM at " & nClock.AlarmTime, , )
     End Sub
 
     Private Sub rbnAlarm_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbnAlarm.CheckedChanged

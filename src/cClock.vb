@@ -7,6 +7,7 @@ Option Strict On
 Public Class cClock
     Inherits cTime
     Public sAlarmTime As String
+    Public Event Alarm()
     Public Property AlarmTime() As String
         Get
             AlarmTime = sAlarmTime
@@ -17,5 +18,6 @@ Public Class cClock
     End Property
     Public Overrides Sub IncrementSecond()
         MyBase.IncrementSecond()
+        If Hour & ":" & Minute & ":" & Second = sAlarmTime Then RaiseEvent Alarm()
     End Sub
 End Class
