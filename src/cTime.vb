@@ -36,18 +36,14 @@ Public Class cTime
     Public Overridable Sub IncrementSecond()
         intSecond += 1
         ' Reaching 60 carries one minute and resets seconds, so 12:59:59 becomes 13:00:00.
-        If intSecond >= 0 AndAlso intSecond < 60 Then
-            intSecond = intSecond
-        Else
+        If intSecond < 0 OrElse intSecond >= 60 Then
             IncrementMinute()
             intSecond = 0
         End If
     End Sub
     Public Sub IncrementMinute()
         intMinute += 1
-        If intMinute >= 0 AndAlso intMinute < 60 Then
-            intMinute = intMinute
-        Else
+        If intMinute < 0 OrElse intMinute >= 60 Then
             IncrementHour()
             intMinute = 0
         End If
@@ -55,9 +51,7 @@ Public Class cTime
     Public Sub IncrementHour()
         intHour += 1
         ' Hours wrap from 23 to 0, so 23:59:59 plus one second gives 0:00:00.
-        If intHour >= 0 AndAlso intHour < 24 Then
-            intHour = intHour
-        Else
+        If intHour < 0 OrElse intHour >= 24 Then
             intHour = 0
         End If
     End Sub
