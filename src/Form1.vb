@@ -21,7 +21,6 @@ Public Class Form1
     Public nTime As New cTime
     Public nClock As New cClock
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim sText As String
         Dim i As Integer
         ' Hours stop at 23 while minutes and seconds go on to 59, so the shared range 0 to 23 is
         ' filled in one loop.
@@ -69,9 +68,7 @@ Public Class Form1
     End Sub
 
     Private Sub AlarmHandler()
-
-
-        MsgBox("ALARM at " & nClock.AlarmTime, , )
+        MsgBox("ALARM at " & nClock.AlarmTime)
     End Sub
 
     Private Sub rbnAlarm_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbnAlarm.CheckedChanged
