@@ -80,7 +80,7 @@ Public Class Form1
         grpTime.Text = "Time"
     End Sub
 
-    Private Sub cmdSet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSet.Click
+    Private Sub btnSet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSet.Click
         ' grpTime is disabled in the designer, so the drop-downs can only be used after Set is
         ' clicked; clicking it again stores the picked time and disables them.
         If grpTime.Enabled Then SetTime()
